@@ -11,6 +11,420 @@ Imports System.Xml.Serialization
 
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.6387"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="ServiceSoap", [Namespace]:="http://services.example/")>  _
+Public Class Service
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+    
+    Private ComputeHashOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnComputeHashOperationCompleted)
+    
+    Private ReturnIndividualInstallKeyOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnReturnIndividualInstallKeyOperationCompleted)
+    
+    Private RegisterOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnRegisterOperationCompleted)
+    
+    Private RegisterManualOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnRegisterManualOperationCompleted)
+    
+    Private RegisterUsingPrevReleaseOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnRegisterUsingPrevReleaseOperationCompleted)
+    
+    Private ActivateOnlyOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnActivateOnlyOperationCompleted)
+    
+    Private ActivateOnlyManualOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnActivateOnlyManualOperationCompleted)
+    
+    Private ReActivationOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnReActivationOperationCompleted)
+    
+    Private DeActivationOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnDeActivationOperationCompleted)
+    
+    Private ChangeActPasswordOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnChangeActPasswordOperationCompleted)
+    
+    Private FindDealersOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnFindDealersOperationCompleted)
+    
+    Private FindAccountantsOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnFindAccountantsOperationCompleted)
+    
+    Private FindDealersNewOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnFindDealersNewOperationCompleted)
+    
+    Private FindAccountantsNewOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnFindAccountantsNewOperationCompleted)
+    
+    Private UpdatesCheckOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnUpdatesCheckOperationCompleted)
+    
+    Private UpdatesCheckNewOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnUpdatesCheckNewOperationCompleted)
+    
+    Private ErrorReportOperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnErrorReportOperationCompleted)
+    
+    Private ErrorReport2OperationCompleted As New System.Threading.SendOrPostCallback(AddressOf Me.OnErrorReport2OperationCompleted)
+    
+    '''<remarks/>
+    Public Sub New()
+        MyBase.New
+        Me.Url = "http://services.example/Service.asmx"
+    End Sub
+    
+    '''<remarks/>
+    Public Event ComputeHashCompleted As ComputeHashCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ReturnIndividualInstallKeyCompleted As ReturnIndividualInstallKeyCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event RegisterCompleted As RegisterCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event RegisterManualCompleted As RegisterManualCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event RegisterUsingPrevReleaseCompleted As RegisterUsingPrevReleaseCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ActivateOnlyCompleted As ActivateOnlyCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ActivateOnlyManualCompleted As ActivateOnlyManualCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ReActivationCompleted As ReActivationCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event DeActivationCompleted As DeActivationCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ChangeActPasswordCompleted As ChangeActPasswordCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event FindDealersCompleted As FindDealersCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event FindAccountantsCompleted As FindAccountantsCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event FindDealersNewCompleted As FindDealersNewCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event FindAccountantsNewCompleted As FindAccountantsNewCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event UpdatesCheckCompleted As UpdatesCheckCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event UpdatesCheckNewCompleted As UpdatesCheckNewCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ErrorReportCompleted As ErrorReportCompletedEventHandler
+    
+    '''<remarks/>
+    Public Event ErrorReport2Completed As ErrorReport2CompletedEventHandler
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function ComputeHash(ByVal Value As String) As String
+        Dim results() As Object = Me.Invoke("ComputeHash", New Object() {Value})
+        Return CType(results(0),String)
+    End Function
+    
+    '''<remarks/>
+    Public Sub ComputeHashAsync(ByVal Value As String, ByVal userState As Object)
+        Me.InvokeAsync("ComputeHash", New Object() {Value}, Me.ComputeHashOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnComputeHashOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ComputeHashCompleted(Me, New ComputeHashCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function ReturnIndividualInstallKey(ByVal SerialNumber As String, ByVal MachineID As String) As String
+        Dim results() As Object = Me.Invoke("ReturnIndividualInstallKey", New Object() {SerialNumber, MachineID})
+        Return CType(results(0),String)
+    End Function
+    
+    '''<remarks/>
+    Public Sub ReturnIndividualInstallKeyAsync(ByVal SerialNumber As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("ReturnIndividualInstallKey", New Object() {SerialNumber, MachineID}, Me.ReturnIndividualInstallKeyOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnReturnIndividualInstallKeyOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ReturnIndividualInstallKeyCompleted(Me, New ReturnIndividualInstallKeyCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function Register(ByVal SerialNumber As String, ByVal CompanyName As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("Register", New Object() {SerialNumber, CompanyName, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub RegisterAsync(ByVal SerialNumber As String, ByVal CompanyName As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("Register", New Object() {SerialNumber, CompanyName, MachineID}, Me.RegisterOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnRegisterOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent RegisterCompleted(Me, New RegisterCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function RegisterManual(ByVal SerialNumber As String, ByVal CompanyName As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("RegisterManual", New Object() {SerialNumber, CompanyName, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub RegisterManualAsync(ByVal SerialNumber As String, ByVal CompanyName As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("RegisterManual", New Object() {SerialNumber, CompanyName, MachineID}, Me.RegisterManualOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnRegisterManualOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent RegisterManualCompleted(Me, New RegisterManualCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function RegisterUsingPrevRelease(ByVal PrevSerialNumber As String, ByVal SerialNumber As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("RegisterUsingPrevRelease", New Object() {PrevSerialNumber, SerialNumber, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub RegisterUsingPrevReleaseAsync(ByVal PrevSerialNumber As String, ByVal SerialNumber As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("RegisterUsingPrevRelease", New Object() {PrevSerialNumber, SerialNumber, MachineID}, Me.RegisterUsingPrevReleaseOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnRegisterUsingPrevReleaseOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent RegisterUsingPrevReleaseCompleted(Me, New RegisterUsingPrevReleaseCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function ActivateOnly(ByVal SerialNumber As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("ActivateOnly", New Object() {SerialNumber, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub ActivateOnlyAsync(ByVal SerialNumber As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("ActivateOnly", New Object() {SerialNumber, MachineID}, Me.ActivateOnlyOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivateOnlyOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ActivateOnlyCompleted(Me, New ActivateOnlyCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function ActivateOnlyManual(ByVal SerialNumber As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("ActivateOnlyManual", New Object() {SerialNumber, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub ActivateOnlyManualAsync(ByVal SerialNumber As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("ActivateOnlyManual", New Object() {SerialNumber, MachineID}, Me.ActivateOnlyManualOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActivateOnlyManualOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ActivateOnlyManualCompleted(Me, New ActivateOnlyManualCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function ReActivation(ByVal SerialNumber As String, ByVal Password As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("ReActivation", New Object() {SerialNumber, Password, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub ReActivationAsync(ByVal SerialNumber As String, ByVal Password As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("ReActivation", New Object() {SerialNumber, Password, MachineID}, Me.ReActivationOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnReActivationOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ReActivationCompleted(Me, New ReActivationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function DeActivation(ByVal SerialNumber As String, ByVal Password As String, ByVal MachineID As String) As clRegister
+        Dim results() As Object = Me.Invoke("DeActivation", New Object() {SerialNumber, Password, MachineID})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub DeActivationAsync(ByVal SerialNumber As String, ByVal Password As String, ByVal MachineID As String, ByVal userState As Object)
+        Me.InvokeAsync("DeActivation", New Object() {SerialNumber, Password, MachineID}, Me.DeActivationOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnDeActivationOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent DeActivationCompleted(Me, New DeActivationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function ChangeActPassword(ByVal SerialNumber As String, ByVal Password As String, ByVal NewPassword As String) As clRegister
+        Dim results() As Object = Me.Invoke("ChangeActPassword", New Object() {SerialNumber, Password, NewPassword})
+        Return CType(results(0),clRegister)
+    End Function
+    
+    '''<remarks/>
+    Public Sub ChangeActPasswordAsync(ByVal SerialNumber As String, ByVal Password As String, ByVal NewPassword As String, ByVal userState As Object)
+        Me.InvokeAsync("ChangeActPassword", New Object() {SerialNumber, Password, NewPassword}, Me.ChangeActPasswordOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnChangeActPasswordOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ChangeActPasswordCompleted(Me, New ChangeActPasswordCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function FindDealers(ByVal PostCode As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("FindDealers", New Object() {PostCode})
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    '''<remarks/>
+    Public Sub FindDealersAsync(ByVal PostCode As String, ByVal userState As Object)
+        Me.InvokeAsync("FindDealers", New Object() {PostCode}, Me.FindDealersOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnFindDealersOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent FindDealersCompleted(Me, New FindDealersCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function FindAccountants(ByVal PostCode As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("FindAccountants", New Object() {PostCode})
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    '''<remarks/>
+    Public Sub FindAccountantsAsync(ByVal PostCode As String, ByVal userState As Object)
+        Me.InvokeAsync("FindAccountants", New Object() {PostCode}, Me.FindAccountantsOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnFindAccountantsOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent FindAccountantsCompleted(Me, New FindAccountantsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function FindDealersNew(ByVal PostCode As String, ByVal Country As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("FindDealersNew", New Object() {PostCode, Country})
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    '''<remarks/>
+    Public Sub FindDealersNewAsync(ByVal PostCode As String, ByVal Country As String, ByVal userState As Object)
+        Me.InvokeAsync("FindDealersNew", New Object() {PostCode, Country}, Me.FindDealersNewOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnFindDealersNewOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent FindDealersNewCompleted(Me, New FindDealersNewCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function FindAccountantsNew(ByVal PostCode As String, ByVal Country As String) As System.Data.DataSet
+        Dim results() As Object = Me.Invoke("FindAccountantsNew", New Object() {PostCode, Country})
+        Return CType(results(0),System.Data.DataSet)
+    End Function
+    
+    '''<remarks/>
+    Public Sub FindAccountantsNewAsync(ByVal PostCode As String, ByVal Country As String, ByVal userState As Object)
+        Me.InvokeAsync("FindAccountantsNew", New Object() {PostCode, Country}, Me.FindAccountantsNewOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnFindAccountantsNewOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent FindAccountantsNewCompleted(Me, New FindAccountantsNewCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function UpdatesCheck(ByVal Major As Integer, ByVal Minor As Integer, ByVal Build As Integer) As clUpdate
+        Dim results() As Object = Me.Invoke("UpdatesCheck", New Object() {Major, Minor, Build})
+        Return CType(results(0),clUpdate)
+    End Function
+    
+    '''<remarks/>
+    Public Sub UpdatesCheckAsync(ByVal Major As Integer, ByVal Minor As Integer, ByVal Build As Integer, ByVal userState As Object)
+        Me.InvokeAsync("UpdatesCheck", New Object() {Major, Minor, Build}, Me.UpdatesCheckOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnUpdatesCheckOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent UpdatesCheckCompleted(Me, New UpdatesCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Function UpdatesCheckNew(ByVal Major As Integer, ByVal Minor As Integer, ByVal Build As Integer, ByVal DBVersion As Integer) As clUpdate
+        Dim results() As Object = Me.Invoke("UpdatesCheckNew", New Object() {Major, Minor, Build, DBVersion})
+        Return CType(results(0),clUpdate)
+    End Function
+    
+    '''<remarks/>
+    Public Sub UpdatesCheckNewAsync(ByVal Major As Integer, ByVal Minor As Integer, ByVal Build As Integer, ByVal DBVersion As Integer, ByVal userState As Object)
+        Me.InvokeAsync("UpdatesCheckNew", New Object() {Major, Minor, Build, DBVersion}, Me.UpdatesCheckNewOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnUpdatesCheckNewOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent UpdatesCheckNewCompleted(Me, New UpdatesCheckNewCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Sub ErrorReport(ByVal Message As String)
+        Me.Invoke("ErrorReport", New Object() {Message})
+    End Sub
+    
+    '''<remarks/>
+    Public Sub ErrorReportAsync(ByVal Message As String, ByVal userState As Object)
+        Me.InvokeAsync("ErrorReport", New Object() {Message}, Me.ErrorReportOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnErrorReportOperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ErrorReportCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute()>  _
+    Public Sub ErrorReport2(ByVal Message As String, ByVal Details As String)
+        Me.Invoke("ErrorReport2", New Object() {Message, Details})
+    End Sub
+    
+    '''<remarks/>
+    Public Sub ErrorReport2Async(ByVal Message As String, ByVal Details As String, ByVal userState As Object)
+        Me.InvokeAsync("ErrorReport2", New Object() {Message, Details}, Me.ErrorReport2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnErrorReport2OperationCompleted(ByVal arg As Object)
+        Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+        RaiseEvent ErrorReport2Completed(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+    End Sub
+    
+    '''<remarks/>
+    Public Shadows Sub CancelAsync(ByVal userState As Object)
+        MyBase.CancelAsync(userState)
+    End Sub
+End Class
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.6411"),  _
  System.SerializableAttribute(),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
